@@ -1,13 +1,10 @@
 Public Class MainForm
     Dim isRegistered As Boolean = False
-    Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub MainForm_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         btnEnableMe.Enabled = False
         LblStat.ForeColor = Color.Red
     End Sub
-    ''' <summary>
-    ''' Runs on btnSaveAs clicks, not btnEnableMe, despite its name.
-    ''' </summary>
-    Private Sub btnEnableMe_Click(sender As System.Object, e As System.EventArgs) Handles btnSaveAs.Click
+    Private Sub btnSaveAs_Click(sender As System.Object, e As System.EventArgs) Handles btnSaveAs.Click
         checkRegStat()
     End Sub
     Public Sub checkRegStat()
@@ -39,7 +36,7 @@ Public Class MainForm
 
     End Sub
 
-    Private Sub btnEnableMe_Click_1(sender As System.Object, e As System.EventArgs) Handles btnEnableMe.Click
+    Private Sub btnEnableMe_Click(sender As System.Object, e As System.EventArgs) Handles btnEnableMe.Click
         btnSaveAs.Enabled = True
     End Sub
 

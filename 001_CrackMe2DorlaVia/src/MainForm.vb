@@ -41,7 +41,7 @@ Public Class MainForm
     End Sub
 
     Private Sub btnAbout_Click(sender As System.Object, e As System.EventArgs) Handles btnAbout.Click
-        MsgBox("Crack Me #2 for ""Demystifying dot NET reverse engineering"" series on InfoSec Institute." & Chr(13) & Chr(10) & "By AllaVel - www.author-site.example", MsgBoxStyle.Information, "About")
+        MsgBox("Crack Me #2 for ""Demystifying dot NET reverse engineering"" series on InfoSec Institute." & vbCrLf & "By AllaVel - www.author-site.example", MsgBoxStyle.Information, "About")
 
     End Sub
 End Class
